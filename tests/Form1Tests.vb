@@ -1,0 +1,85 @@
+Public Class Form1Tests
+
+    Private Shared Function ShownForm(hours As String, rate As String, Optional holiday As Boolean = False) As Form1
+        Dim Form As New Form1()
+        Form.Show()
+        Form.HoursComboBox.Text = hours
+        Form.RateComboBox.Text = rate
+        Form.Holiday.Checked = holiday
+        Return Form
+    End Function
+
+    Private Shared Function PayTexts(form As Form1) As String()
+        Return {form.RegularText.Text, form.OvertimeText.Text, form.GrossText.Text}
+    End Function
+
+    <Fact>
+    Public Sub StartShowsTheInputsPayBoxesAndButtons()
+        Using Form = ShownForm("", "")
+            Assert.Equal({"20"}, Form.HoursComboBox.Items.Cast(Of String)())
+            Assert.Equal({"7.50", "12.00"}, Form.RateComboBox.Items.Cast(Of String)())
+            Assert.Equal("Holiday?", Form.Holiday.Text)
+            Assert.Equal({"Regular Pay", "Overtime Pay", "Gross Pay"}, {Form.RegularLabel.Text, Form.OvertimeLabel.Text, Form.GrossLabel.Text})
+            Assert.Equal({"&Calculate", "Clea&r", "&Quit"}, {Form.Calculate.Text, Form.Clear.Text, Form.Quit.Text})
+            Assert.Equal(GetType(Form1), GetType(Form1).Assembly.EntryPoint.DeclaringType)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CalculatePaysRegularOvertimeAndHolidayOvertime()
+        Using Form = ShownForm("40", "12.00")
+            Form.Calculate.PerformClick()
+            Assert.Equal({"480.00", "", "480.00"}, PayTexts(Form))
+        End Using
+        Using Form = ShownForm("45", "12.00")
+            Form.Calculate.PerformClick()
+            Assert.Equal({"480.00", "90", "570.00"}, PayTexts(Form))
+        End Using
+        Using Form = ShownForm("45", "12.00", holiday:=True)
+            Form.Calculate.PerformClick()
+            Assert.Equal({"480.00", "120.00", "600.00"}, PayTexts(Form))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClearEmptiesThePayBoxes()
+        Using Form = ShownForm("45", "12.00")
+            Form.Calculate.PerformClick()
+            Form.Clear.PerformClick()
+            Assert.Equal({"", "", ""}, PayTexts(Form))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ChangingHoursOrRateEmptiesThePayBoxes()
+        Using Form = ShownForm("45", "12.00")
+            Form.Calculate.PerformClick()
+            Form.HoursComboBox.Text = "44"
+            Assert.Equal({"", "", ""}, PayTexts(Form))
+            Form.Calculate.PerformClick()
+            Form.RateComboBox.Text = "7.50"
+            Assert.Equal({"", "", ""}, PayTexts(Form))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub QuitClosesTheWindow()
+        Dim Form = ShownForm("", "")
+        Dim Closed As Boolean
+        AddHandler Form.FormClosed, Sub() Closed = True
+        Form.Quit.PerformClick()
+        Assert.True(Closed)
+        Assert.True(Form.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub CalculateWithEmptyOrNonNumericInputThrows()
+        Using Form = ShownForm("", "12.00")
+            Assert.Throws(Of InvalidCastException)(Sub() Form.Calculate.PerformClick())
+        End Using
+        Using Form = ShownForm("45", "abc")
+            Assert.Throws(Of InvalidCastException)(Sub() Form.Calculate.PerformClick())
+        End Using
+    End Sub
+
+End Class
