@@ -13,6 +13,13 @@ Public Class Form1Tests
         Return {form.RegularText.Text, form.OvertimeText.Text, form.GrossText.Text}
     End Function
 
+    Private Shared Function CalculatedPay(hours As String, rate As String, Optional holiday As Boolean = False) As String()
+        Using Form = ShownForm(hours, rate, holiday)
+            Form.Calculate.PerformClick()
+            Return PayTexts(Form)
+        End Using
+    End Function
+
     <Fact>
     Public Sub StartShowsTheInputsPayBoxesAndButtons()
         Using Form = ShownForm("", "")
@@ -27,18 +34,9 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub CalculatePaysRegularOvertimeAndHolidayOvertime()
-        Using Form = ShownForm("40", "12.00")
-            Form.Calculate.PerformClick()
-            Assert.Equal({"480.00", "", "480.00"}, PayTexts(Form))
-        End Using
-        Using Form = ShownForm("45", "12.00")
-            Form.Calculate.PerformClick()
-            Assert.Equal({"480.00", "90", "570.00"}, PayTexts(Form))
-        End Using
-        Using Form = ShownForm("45", "12.00", holiday:=True)
-            Form.Calculate.PerformClick()
-            Assert.Equal({"480.00", "120.00", "600.00"}, PayTexts(Form))
-        End Using
+        Assert.Equal({"480.00", "", "480.00"}, CalculatedPay("40", "12.00"))
+        Assert.Equal({"480.00", "90", "570.00"}, CalculatedPay("45", "12.00"))
+        Assert.Equal({"480.00", "120.00", "600.00"}, CalculatedPay("45", "12.00", holiday:=True))
     End Sub
 
     <Fact>
