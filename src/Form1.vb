@@ -45,8 +45,12 @@ Public Class Form1
     End Sub
 
     Private Sub Calculate_Click(sender As Object, e As EventArgs) Handles Calculate.Click
-        ' Both texts convert implicitly, so empty or non-numeric input throws.
-        Calculation(HoursComboBox.Text, RateComboBox.Text)
+        ' Both texts convert implicitly, so empty, non-numeric or too large input is reported instead of calculated.
+        Try
+            Calculation(HoursComboBox.Text, RateComboBox.Text)
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
+            MessageBox.Show("Enter a number for hours and for rate.")
+        End Try
     End Sub
 
 End Class

@@ -70,14 +70,29 @@ Public Class Form1Tests
         Assert.True(Form.IsDisposed)
     End Sub
 
+    ' Clicks Calculate and closes each message box that it opens; returns the pay texts and whether one opened.
+    Private Shared Function ReportedPay(hours As String, rate As String, ByRef reported As Boolean) As String()
+        Dim Shown As Boolean
+        Using Form = ShownForm(hours, rate), Closer As New Timer With {.Interval = 100, .Enabled = True}
+            AddHandler Closer.Tick, Sub()
+                                        For Each Open In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot Form).ToList()
+                                            Shown = True
+                                            Open.Close()
+                                        Next
+                                    End Sub
+            Form.Calculate.PerformClick()
+            reported = Shown
+            Return PayTexts(Form)
+        End Using
+    End Function
+
     <Fact>
-    Public Sub CalculateWithEmptyOrNonNumericInputThrows()
-        Using Form = ShownForm("", "12.00")
-            Assert.Throws(Of InvalidCastException)(Sub() Form.Calculate.PerformClick())
-        End Using
-        Using Form = ShownForm("45", "abc")
-            Assert.Throws(Of InvalidCastException)(Sub() Form.Calculate.PerformClick())
-        End Using
+    Public Sub CalculateReportsEmptyNonNumericOrTooLargeInput()
+        For Each Pair In {({"", "12.00"}), ({"45", "abc"}), ({"3000000000", "12.00"})}
+            Dim Reported As Boolean
+            Assert.Equal({"", "", ""}, ReportedPay(Pair(0), Pair(1), Reported))
+            Assert.True(Reported, String.Join(" ", Pair))
+        Next
     End Sub
 
 End Class
