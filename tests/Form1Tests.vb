@@ -70,29 +70,21 @@ Public Class Form1Tests
         Assert.True(Form.IsDisposed)
     End Sub
 
-    ' Clicks Calculate and closes each message box that it opens; returns the pay texts and whether one opened.
-    Private Shared Function ReportedPay(hours As String, rate As String, ByRef reported As Boolean) As String()
-        Dim Shown As Boolean
-        Using Form = ShownForm(hours, rate), Closer As New Timer With {.Interval = 100, .Enabled = True}
+    <Fact>
+    Public Sub CalculateReportsEmptyNonNumericOrTooLargeInput()
+        Dim Reported As Integer
+        Using Closer As New Timer With {.Interval = 100, .Enabled = True}
             AddHandler Closer.Tick, Sub()
-                                        For Each Open In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot Form).ToList()
-                                            Shown = True
+                                        For Each Open In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f IsNot Form1).ToList()
+                                            Reported += 1
                                             Open.Close()
                                         Next
                                     End Sub
-            Form.Calculate.PerformClick()
-            reported = Shown
-            Return PayTexts(Form)
+            Assert.Equal({"", "", ""}, CalculatedPay("", "12.00"))
+            Assert.Equal({"", "", ""}, CalculatedPay("45", "abc"))
+            Assert.Equal({"", "", ""}, CalculatedPay("3000000000", "12.00"))
         End Using
-    End Function
-
-    <Fact>
-    Public Sub CalculateReportsEmptyNonNumericOrTooLargeInput()
-        For Each Pair In {({"", "12.00"}), ({"45", "abc"}), ({"3000000000", "12.00"})}
-            Dim Reported As Boolean
-            Assert.Equal({"", "", ""}, ReportedPay(Pair(0), Pair(1), Reported))
-            Assert.True(Reported, String.Join(" ", Pair))
-        Next
+        Assert.Equal(3, Reported)
     End Sub
 
 End Class
