@@ -26,7 +26,7 @@ Public Class Form1
         ' Stays zero at 40 hours or fewer, so gross equals regular.
         Dim OvertimePay As Decimal
         If (hours > 40) And Holiday.Checked = False Then
-            OvertimePay = (hours - 40) * (1.5) * rate
+            OvertimePay = (hours - 40) * 1.5 * rate
             OvertimeText.Text = OvertimePay
             ' Cap at 40 only after overtime is figured, so regular pay covers the first 40 hours.
             ' For example, 45 hours at 12.00 gives 90 overtime, 480 regular and 570 gross.
